@@ -145,7 +145,7 @@ Partial Class Player4
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(884, 362)
         Me.Controls.Add(Me.lblpoints2)
         Me.Controls.Add(Me.lblpoints4)

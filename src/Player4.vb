@@ -357,7 +357,7 @@ Public Class Player4
             End If
         Next
 
-        For p1_4 = value4 To i4 - 10
+        For p1_4 = value4 To i4
             If x1 = X44(p1_4) And y1 = Y44(p1_4) Then
                 Startvalue()
                 p1enable = False
