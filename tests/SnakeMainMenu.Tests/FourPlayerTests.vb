@@ -47,14 +47,6 @@ Public Class FourPlayerTests
     End Sub
 
     <Fact>
-    Public Sub ZurueckShowsTheMainMenu()
-        Dim info = Shown(Of FourPlayer)()
-        info.cmdZurueck.PerformClick()
-        Assert.True(info.IsDisposed)
-        Assert.True(Open(Of MainMenu)().Visible)
-    End Sub
-
-    <Fact>
     Public Sub AKeyStartsAllFourInTheirStartDirectionsAndSpacePauses()
         Dim game = StartGame()
         Press(game, Keys.Enter)

@@ -57,4 +57,16 @@ Public Class MenuTests
         Assert.True(help.IsDisposed)
         Assert.True(Open(Of MainMenu)().Visible)
     End Sub
+
+    <Theory>
+    <InlineData(GetType(Singleplayer), "ButtonGreen2")>
+    <InlineData(GetType(DualPlayer), "cmdZurueck")>
+    <InlineData(GetType(FourPlayer), "cmdZurueck")>
+    Public Sub ZurueckOfEachSetupShowsAMainMenu(setup As Type, zurueck As String)
+        Dim form = CType(Activator.CreateInstance(setup), Form)
+        form.Show()
+        CType(form.Controls(zurueck), Button).PerformClick()
+        Assert.True(form.IsDisposed)
+        Assert.True(Open(Of MainMenu)().Visible)
+    End Sub
 End Class

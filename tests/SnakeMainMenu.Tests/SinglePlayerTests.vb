@@ -41,14 +41,6 @@ Public Class SinglePlayerTests
     End Sub
 
     <Fact>
-    Public Sub ZurueckOpensAMainMenu()
-        Dim setup = Shown(Of Singleplayer)()
-        setup.ButtonGreen2.PerformClick()
-        Assert.True(setup.IsDisposed)
-        Assert.True(Open(Of MainMenu)().Visible)
-    End Sub
-
-    <Fact>
     Public Sub AKeyStartsTheGameAndTheArrowsSteerButNeverBackwards()
         Dim game = StartGame()
         Assert.False(game.Timer1.Enabled)

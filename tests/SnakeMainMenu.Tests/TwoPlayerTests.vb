@@ -30,14 +30,6 @@ Public Class TwoPlayerTests
     End Sub
 
     <Fact>
-    Public Sub ZurueckShowsTheMainMenu()
-        Dim setup = Shown(Of DualPlayer)()
-        setup.cmdZurueck.PerformClick()
-        Assert.True(setup.IsDisposed)
-        Assert.True(Open(Of MainMenu)().Visible)
-    End Sub
-
-    <Fact>
     Public Sub AKeyStartsBothSnakesInOppositeDirectionsAndTick4TakesTheSetup()
         Dim game = StartGame()
         Press(game, Keys.Enter)
