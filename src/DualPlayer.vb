@@ -8,8 +8,8 @@ Public Class DualPlayer
         Else
             speed = 100 - numspeed.Value
         End If
-        color1 = lstfarbe1.SelectedItem
-        color2 = lstfarbe2.SelectedItem
+        color1 = lstfarbe1.Text
+        color2 = lstfarbe2.Text
         Player1 = txtSpieler1.Text
         Player2 = txtSpieler2.Text
         Form2.Show()

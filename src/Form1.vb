@@ -102,6 +102,7 @@ Public Class Form1
                 points = points + 1
                 Startvalue()
                 MsgBox(Variablen.Player1 + " gewinnt")
+                Exit Sub
             End If
         Next
 
@@ -111,6 +112,7 @@ Public Class Form1
                 points2 = points2 + 1
                 Startvalue()
                 MsgBox(Variablen.Player2 + " gewinnt")
+                Exit Sub
             End If
         Next
         ' This checks player 2's head against player 1's whole visible trail, with no 10-point
@@ -120,6 +122,7 @@ Public Class Form1
                 points = points + 1
                 Startvalue()
                 MsgBox(Variablen.Player1 + " gewinnt")
+                Exit Sub
             End If
         Next
 
@@ -130,6 +133,7 @@ Public Class Form1
                 points2 = points2 + 1
                 Startvalue()
                 MsgBox(Variablen.Player2 + " gewinnt")
+                Exit Sub
             End If
         Next
 
@@ -272,17 +276,17 @@ Public Class Form1
     '---------------FoodEaten---------------------	
     Sub erase_food()
         CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
-        ' Moving the tail index back 20 makes Timer2 redraw black over 20 steps it has already
-        ' cleared. So the tail waits 20 ticks and the snake grows by 20 steps. The self-hit range
-        ' widens with it.
-        value = value - 20
+        ' Moving the tail index back 20, but not below the first recorded point, makes Timer2
+        ' redraw black over steps it has already cleared. So the tail waits up to 20 ticks and the
+        ' snake grows by as many steps. The self-hit range widens with it.
+        value = Math.Max(value - 20, 0)
         show_food()
         lblPoints.Text = "Punkte: " + CStr(points)
     End Sub
 
     Sub erase_food_2()
         CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
-        value2 = value2 - 20
+        value2 = Math.Max(value2 - 20, 0)
         show_food()
         lblPoints2.Text = "Punkte: " + CStr(points2)
     End Sub

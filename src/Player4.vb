@@ -168,7 +168,7 @@ Public Class Player4
 
 
         'wenn P1 und P2 kollidieren:
-        If x1 = x3 And y1 = y3 Or x2 = x4 And y2 = y4 Then
+        If p1enable And p2enable And (x1 = x3 And y1 = y3 Or x2 = x4 And y2 = y4) Then
             ' A head-on crash kills both players. Startvalue adds one death and this block adds
             ' the second.
             Me.CreateGraphics.Clear(Color.Black)
@@ -180,7 +180,7 @@ Public Class Player4
         End If
 
         'wenn P1 und P3 kollidieren:
-        If x1 = x5 And y1 = y5 Or x2 = x6 And y2 = y6 Then
+        If p1enable And p3enable And (x1 = x5 And y1 = y5 Or x2 = x6 And y2 = y6) Then
             Me.CreateGraphics.Clear(Color.Black)
             Startvalue()
             p1enable = False
@@ -190,7 +190,7 @@ Public Class Player4
         End If
 
         'wenn P1 und P4 kollidieren:
-        If x1 = x7 And y1 = y7 Or x2 = x8 And y2 = y8 Then
+        If p1enable And p4enable And (x1 = x7 And y1 = y7 Or x2 = x8 And y2 = y8) Then
             Me.CreateGraphics.Clear(Color.Black)
             Startvalue()
             p1enable = False
@@ -200,7 +200,7 @@ Public Class Player4
         End If
 
         'wenn P2 und P3 kollidieren:
-        If x3 = x5 And y3 = y5 Or x3 = x6 And y3 = y6 Then
+        If p2enable And p3enable And (x3 = x5 And y3 = y5 Or x3 = x6 And y3 = y6) Then
             Me.CreateGraphics.Clear(Color.Black)
             Startvalue()
             p2enable = False
@@ -210,7 +210,7 @@ Public Class Player4
         End If
 
         'wenn P2 und P4 kollidieren:
-        If x3 = x7 And y3 = y7 Or x3 = x8 And y3 = y8 Then
+        If p2enable And p4enable And (x3 = x7 And y3 = y7 Or x3 = x8 And y3 = y8) Then
             Me.CreateGraphics.Clear(Color.Black)
             Startvalue()
             p2enable = False
@@ -220,7 +220,7 @@ Public Class Player4
         End If
 
         'wenn P3 und P4 kollidieren:
-        If x5 = x7 And y5 = y7 Or x6 = x8 And y6 = y8 Then
+        If p3enable And p4enable And (x5 = x7 And y5 = y7 Or x6 = x8 And y6 = y8) Then
             Me.CreateGraphics.Clear(Color.Black)
             Startvalue()
             p3enable = False
@@ -233,7 +233,7 @@ Public Class Player4
         ' against points it has only just left. While i3 is below value3 + 10 the range is empty
         ' and nothing is checked.
         For p3 = value3 To i3 - 10
-            If x6 = X33(p3) And y6 = Y33(p3) Then
+            If p3enable And x6 = X33(p3) And y6 = Y33(p3) Then
                 ' Startvalue comes before every MsgBox so all timers are already stopped. The
                 ' message box runs its own message loop and would otherwise let ticks run while it
                 ' is open.
@@ -243,10 +243,10 @@ Public Class Player4
             End If
         Next
 
-        ' Other players' trails are checked over their full live range, from the tail index to the
-        ' head index.
+        ' Other live players' trails are checked over their full live range, from the tail index to
+        ' the head index. A dead player is off the field until all come back.
         For p3_1 = value To i
-            If x5 = X(p3_1) And y5 = Y(p3_1) Then
+            If p3enable And p1enable And x5 = X(p3_1) And y5 = Y(p3_1) Then
                 Startvalue()
                 p3enable = False
                 MsgBox("P3 stirbt")
@@ -254,7 +254,7 @@ Public Class Player4
         Next
 
         For p3_2 = value2 To i2
-            If x5 = X22(p3_2) And y5 = Y22(p3_2) Then
+            If p3enable And p2enable And x5 = X22(p3_2) And y5 = Y22(p3_2) Then
                 Startvalue()
                 p3enable = False
                 MsgBox("P3 stirbt")
@@ -262,7 +262,7 @@ Public Class Player4
         Next
 
         For p3_4 = value4 To i4
-            If x5 = X44(p3_4) And y5 = Y44(p3_4) Then
+            If p3enable And p4enable And x5 = X44(p3_4) And y5 = Y44(p3_4) Then
                 Startvalue()
                 p3enable = False
                 MsgBox("P3 stirbt")
@@ -270,7 +270,7 @@ Public Class Player4
         Next
 
         For p2 = value2 To i2 - 10
-            If x4 = X22(p2) And y4 = Y22(p2) Then
+            If p2enable And x4 = X22(p2) And y4 = Y22(p2) Then
                 Startvalue()
                 MsgBox("P2 stirbt")
                 p2enable = False
@@ -278,7 +278,7 @@ Public Class Player4
         Next
 
         For p2_1 = value To i
-            If x3 = X(p2_1) And y3 = Y(p2_1) Then
+            If p2enable And p1enable And x3 = X(p2_1) And y3 = Y(p2_1) Then
                 Startvalue()
                 p2enable = False
                 MsgBox("P2 stirbt")
@@ -286,7 +286,7 @@ Public Class Player4
         Next
 
         For p2_3 = value3 To i3
-            If x3 = X33(p2_3) And y3 = Y33(p2_3) Then
+            If p2enable And p3enable And x3 = X33(p2_3) And y3 = Y33(p2_3) Then
                 Startvalue()
                 p2enable = False
                 MsgBox("P2 stirbt")
@@ -294,7 +294,7 @@ Public Class Player4
         Next
 
         For p2_4 = value4 To i4
-            If x3 = X44(p2_4) And y3 = Y44(p2_4) Then
+            If p2enable And p4enable And x3 = X44(p2_4) And y3 = Y44(p2_4) Then
                 Startvalue()
                 p2enable = False
                 MsgBox("P2 stirbt")
@@ -302,7 +302,7 @@ Public Class Player4
         Next
 
         For p4_1 = value3 To i3
-            If x7 = X33(p4_1) And y7 = Y33(p4_1) Then
+            If p4enable And p3enable And x7 = X33(p4_1) And y7 = Y33(p4_1) Then
                 Startvalue()
                 MsgBox("P4 stirbt")
                 p4enable = False
@@ -310,7 +310,7 @@ Public Class Player4
         Next
 
         For p4_2 = value To i
-            If x7 = X(p4_2) And y7 = Y(p4_2) Then
+            If p4enable And p1enable And x7 = X(p4_2) And y7 = Y(p4_2) Then
                 Startvalue()
                 p4enable = False
                 MsgBox("P4 stirbt")
@@ -318,7 +318,7 @@ Public Class Player4
         Next
 
         For p4_21 = value2 To i2
-            If x7 = X22(p4_21) And y7 = Y22(p4_21) Then
+            If p4enable And p2enable And x7 = X22(p4_21) And y7 = Y22(p4_21) Then
                 Startvalue()
                 p4enable = False
                 MsgBox("P4 stirbt")
@@ -326,7 +326,7 @@ Public Class Player4
         Next
 
         For p4_4 = value4 To i4 - 10
-            If x8 = X44(p4_4) And y8 = Y44(p4_4) Then
+            If p4enable And x8 = X44(p4_4) And y8 = Y44(p4_4) Then
                 Startvalue()
                 p4enable = False
                 MsgBox("P4 stirbt")
@@ -334,7 +334,7 @@ Public Class Player4
         Next
 
         For p1_2 = value To i - 10
-            If x2 = X(p1_2) And y2 = Y(p1_2) Then
+            If p1enable And x2 = X(p1_2) And y2 = Y(p1_2) Then
                 Startvalue()
                 MsgBox("P1 stirbt")
                 p1enable = False
@@ -342,7 +342,7 @@ Public Class Player4
         Next
 
         For p1_22 = value2 To i2
-            If x2 = X22(p1_22) And y2 = Y22(p1_22) Then
+            If p1enable And p2enable And x2 = X22(p1_22) And y2 = Y22(p1_22) Then
                 Startvalue()
                 p1enable = False
                 MsgBox("P1 stirbt")
@@ -350,7 +350,7 @@ Public Class Player4
         Next
 
         For p1_3 = value3 To i3
-            If x1 = X33(p1_3) And y1 = Y33(p1_3) Then
+            If p1enable And p3enable And x1 = X33(p1_3) And y1 = Y33(p1_3) Then
                 Startvalue()
                 p1enable = False
                 MsgBox("P1 stirbt")
@@ -358,7 +358,7 @@ Public Class Player4
         Next
 
         For p1_4 = value4 To i4
-            If x1 = X44(p1_4) And y1 = Y44(p1_4) Then
+            If p1enable And p4enable And x1 = X44(p1_4) And y1 = Y44(p1_4) Then
                 Startvalue()
                 p1enable = False
                 MsgBox("P1 stirbt")
@@ -719,28 +719,28 @@ Public Class Player4
 
     Public Sub erase_food()
         Me.CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
-        ' This moves the tail index back 20 history entries. For the next 20 ticks Timer2 erases
-        ' points that are already black while the head keeps advancing. The collision loops also
+        ' This moves the tail index back 20 history entries, but not below the first. For up to 20
+        ' ticks Timer2 erases points that are already black while the head keeps advancing. The collision loops also
         ' scan from value again, so those 20 entries count as trail.
-        value = value - 20
+        value = Math.Max(value - 20, 0)
         show_food()
     End Sub
 
     Public Sub erase_food_2()
         Me.CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
-        value2 = value2 - 20
+        value2 = Math.Max(value2 - 20, 0)
         show_food()
     End Sub
 
     Public Sub erase_food_3()
         Me.CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
-        value3 = value3 - 20
+        value3 = Math.Max(value3 - 20, 0)
         show_food()
     End Sub
 
     Public Sub erase_food_4()
         Me.CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
-        value4 = value4 - 20
+        value4 = Math.Max(value4 - 20, 0)
         show_food()
     End Sub
 
@@ -805,6 +805,8 @@ Public Class Player4
         ' Survivors start again on the next key press.
         penable = penable + 1
         Me.CreateGraphics.Clear(Color.Black)
+        ' The clear wiped the food, so the next key press after 150 ticks shows new food.
+        foodshown = False
     End Sub
     Private Sub player4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Any zero index means a new round, after Load or Startvalue. Dead players' timers never
@@ -943,9 +945,9 @@ Public Class Player4
                 Timer4.Start()
                 Timer6.Start()
                 Timer8.Start()
-                ' Eraser timers resume only if player 1 has passed 150 ticks, mirroring when they
-                ' were first started.
-                If i > 150 Then
+                ' Eraser timers resume once a live player has passed 150 ticks, mirroring when they
+                ' were first started. A dead player's counter stays at 1.
+                If i > 150 Or i2 > 150 Or i3 > 150 Or i4 > 150 Then
                     Timer2.Start()
                     Timer5.Start()
                     Timer7.Start()

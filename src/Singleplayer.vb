@@ -29,7 +29,7 @@ Public Class Singleplayer
         End If
         ' Stored before go.Show(), so the values are in place when the new form loads.
         Variablen.Player1 = txtName.Text
-        Variablen.color1 = cmbcolor.SelectedItem
+        Variablen.color1 = cmbcolor.Text
         go.Show()
         Me.Close()
     End Sub

@@ -109,6 +109,7 @@ Public Class frmSinglePlayer
                 nicht_richtung = ""
                 points = 0
                 lblPoints.Text = "Punkte: " & points
+                Exit For
             End If
         Next
     End Sub
@@ -237,9 +238,9 @@ Public Class frmSinglePlayer
         Me.CreateGraphics.DrawRectangle(foodErase, foodx, foody, 2, 2)
         points = points + 1
         lblPoints.Text = "Punkte: " & points 'Punkteanzeige aktualisieren
-        ' Moving the tail index back 20 makes Timer2 repaint 20 points that are already black, so
-        ' the tail pauses for about 20 ticks and the snake grows by 20 pixels.
-        count2 = count2 - 20
+        ' Moving the tail index back 20, but not below its start, makes Timer2 repaint points that
+        ' are already black, so the tail pauses for up to 20 ticks and the snake grows as much.
+        count2 = Math.Max(count2 - 20, 1)
         show_food()
     End Sub
 

@@ -85,6 +85,43 @@ Public Class FourPlayerTests
     End Sub
 
     <Fact>
+    Public Sub ADeadPlayerIsNoLongerOnTheField()
+        Dim game = StartGame()
+        Assert.Equal({"P2 stirbt"}, Play(game, "Enter W Timer4*276 Timer8"))
+        Dim route = String.Join(" ", Enumerable.Repeat("Timer1 Timer8", 550))
+        Assert.Equal({"P3 und P4 sterben", "Player 1 gewinnt !"}, Play(game, "Enter " & route))
+    End Sub
+
+    <Fact>
+    Public Sub EatingRightAfterTheTailStartsGrowsTheSnakeFromItsStart()
+        Dim game = StartGame()
+        Play(game, "Enter Timer1*151")
+        SetField(game, "foodx", game.x1 + 1)
+        SetField(game, "foody", game.y1)
+        Assert.Empty(Play(game, "Timer8"))
+        Tick(game.Timer2)
+        Assert.Equal(1, Field(game, "value"))
+    End Sub
+
+    <Fact>
+    Public Sub NewFoodComesAfterADeathClearedTheField()
+        Dim game = StartGame()
+        Play(game, "Enter Timer1*151 Enter")
+        Assert.Equal({"P3 stirbt"}, Play(game, "Z Timer6*80 Timer8"))
+        SetField(game, "foodx", 0)
+        Play(game, "Enter Timer1*151 Enter")
+        Assert.NotEqual(0, Field(game, "foodx"))
+    End Sub
+
+    <Fact>
+    Public Sub PauseWhilePlayer1IsDeadResumesTheOtherTails()
+        Dim game = StartGame()
+        Assert.Equal({"P1 stirbt"}, Play(game, "Enter Up Timer1*276 Timer8"))
+        Play(game, "Enter Timer4*151 Space Space")
+        Assert.True(game.Timer5.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub TheLastOneLeftScoresAndTheNextKeyBringsAllBack()
         Dim game = StartGame()
         Assert.Equal({"P3 stirbt"}, Play(game, "Enter Z Timer6*80 Timer8"))

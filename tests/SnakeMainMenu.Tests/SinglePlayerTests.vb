@@ -61,18 +61,21 @@ Public Class SinglePlayerTests
         Assert.True(game.Timer1.Enabled)
     End Sub
 
-    <Fact>
-    Public Sub EatingScoresAPointAndMovesTheTailBack20()
+    <Theory>
+    <InlineData(148, 32)>
+    <InlineData(98, 1)>
+    Public Sub EatingScoresAPointAndMovesTheTailBack20ButNotBeforeItsStart(moves As Integer, tail As Integer)
         Dim game = StartGame()
         Press(game, Keys.Right)
-        Tick(game.Timer1, 98)
+        Tick(game.Timer1, moves)
         Assert.True(game.Timer2.Enabled)
-        Dim tail = CInt(Field(game, "count2"))
-        SetField(game, "foodx", 200L)
+        SetField(game, "foodx", 102L + moves)
         SetField(game, "foody", 100L)
         Tick(game.Timer1)
         Assert.Equal("Punkte: 1", game.lblPoints.Text)
-        Assert.Equal(tail + 1 - 20, CInt(Field(game, "count2")))
+        Assert.Equal(tail, CInt(Field(game, "count2")))
+        Tick(game.Timer2)
+        Tick(game.Timer1)
     End Sub
 
     <Theory>

@@ -65,6 +65,34 @@ Public Class TwoPlayerTests
     End Sub
 
     <Fact>
+    Public Sub ACrashScoresOnceEvenWhereTheTrailCrossesTheStart()
+        Dim game = StartGame()
+        For Each key In {Keys.A, Keys.S, Keys.D}
+            Press(game, Keys.Enter, key)
+            Tick(game.Timer4, 5)
+        Next
+        Press(game, Keys.W)
+        Assert.Equal("Anna gewinnt", TickUntilMessage(10, game.Timer4))
+        Assert.Equal("Punkte: 1|Punkte: 0", Points(game))
+    End Sub
+
+    <Fact>
+    Public Sub EatingRightAfterTheFoodAppearsGrowsBothSnakesFromTheirStart()
+        Dim game = StartGame()
+        Press(game, Keys.Enter, Keys.Right, Keys.D)
+        Tick(game.Timer4, 149)
+        Tick(game.Timer1, 149)
+        SetField(game, "foodx", game.x2 + 1)
+        SetField(game, "foody", game.y2)
+        Tick(game.Timer1)
+        SetField(game, "foodx", game.x4)
+        SetField(game, "foody", game.y4)
+        Tick(game.Timer4)
+        Assert.Equal({0, 0}, {CInt(Field(game, "value")), CInt(Field(game, "value2"))})
+        Assert.Equal(Nothing, TickUntilMessage(1, game.Timer1, game.Timer2, game.Timer4, game.Timer5))
+    End Sub
+
+    <Fact>
     Public Sub ResetZeroesThePointsCheatAnswersAndMenuGoesBack()
         Dim game = StartGame()
         Press(game, Keys.Up)
