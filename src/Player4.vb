@@ -720,8 +720,8 @@ Public Class Player4
     Public Sub erase_food()
         Me.CreateGraphics.DrawRectangle(food_erase, foodx, foody, 1, 1)
         ' This moves the tail index back 20 history entries, but not below the first. For up to 20
-        ' ticks Timer2 erases points that are already black while the head keeps advancing. The collision loops also
-        ' scan from value again, so those 20 entries count as trail.
+        ' ticks Timer2 erases points that are already black while the head keeps advancing. The
+        ' collision loops also scan from value again, so those entries count as trail.
         value = Math.Max(value - 20, 0)
         show_food()
     End Sub
