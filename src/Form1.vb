@@ -348,7 +348,7 @@ Public Class Form1
 
             ' r decides the start directions. Odd sends player 1 left and player 2 right, even the
             ' reverse. The two snakes always start facing opposite ways.
-            If Int(r) Mod 2 = 1 Then
+            If r Mod 2 = 1 Then
                 keypressed = "left"
                 keypressed2 = "d"
             Else
@@ -368,37 +368,35 @@ Public Class Form1
             y4 = 200
         End If
 
-        ' The key codes are Down 40, Up 38, Right 39, Left 37, S 83, W 87, D 68, A 65 and Space
-        ' 32.
-        If e.KeyCode = 40 And Not prev = "down" Then
+        If e.KeyCode = Keys.Down And Not prev = "down" Then
             keypressed = "down"
         End If
-        If e.KeyCode = 38 And Not prev = "up" Then
+        If e.KeyCode = Keys.Up And Not prev = "up" Then
             keypressed = "up"
         End If
-        If e.KeyCode = 39 And Not prev = "right" Then
+        If e.KeyCode = Keys.Right And Not prev = "right" Then
             keypressed = "right"
         End If
-        If e.KeyCode = 37 And Not prev = "left" Then
+        If e.KeyCode = Keys.Left And Not prev = "left" Then
             keypressed = "left"
         End If
         '-----------Controll----Player2------------
-        If e.KeyCode = 83 And Not prev2 = "s" Then
+        If e.KeyCode = Keys.S And Not prev2 = "s" Then
             keypressed2 = "s"
         End If
-        If e.KeyCode = 87 And Not prev2 = "w" Then
+        If e.KeyCode = Keys.W And Not prev2 = "w" Then
             keypressed2 = "w"
         End If
-        If e.KeyCode = 68 And Not prev2 = "d" Then
+        If e.KeyCode = Keys.D And Not prev2 = "d" Then
             keypressed2 = "d"
         End If
-        If e.KeyCode = 65 And Not prev2 = "a" Then
+        If e.KeyCode = Keys.A And Not prev2 = "a" Then
             keypressed2 = "a"
         End If
 
 
         'Pause or resume game
-        If e.KeyCode = 32 Then
+        If e.KeyCode = Keys.Space Then
             ' Timer1.Enabled is the pause flag. Space toggles it and all four movement timers
             ' together.
             If Timer1.Enabled = True Then
