@@ -301,48 +301,48 @@ Public Class Player4
             End If
         Next
 
-        For p4_1 = value3 To i3
-            If p4enable And p3enable And x7 = X33(p4_1) And y7 = Y33(p4_1) Then
+        For p4_3 = value3 To i3
+            If p4enable And p3enable And x7 = X33(p4_3) And y7 = Y33(p4_3) Then
                 Startvalue()
                 MsgBox("P4 stirbt")
                 p4enable = False
             End If
         Next
 
-        For p4_2 = value To i
-            If p4enable And p1enable And x7 = X(p4_2) And y7 = Y(p4_2) Then
+        For p4_1 = value To i
+            If p4enable And p1enable And x7 = X(p4_1) And y7 = Y(p4_1) Then
                 Startvalue()
                 p4enable = False
                 MsgBox("P4 stirbt")
             End If
         Next
 
-        For p4_21 = value2 To i2
-            If p4enable And p2enable And x7 = X22(p4_21) And y7 = Y22(p4_21) Then
+        For p4_2 = value2 To i2
+            If p4enable And p2enable And x7 = X22(p4_2) And y7 = Y22(p4_2) Then
                 Startvalue()
                 p4enable = False
                 MsgBox("P4 stirbt")
             End If
         Next
 
-        For p4_4 = value4 To i4 - 10
-            If p4enable And x8 = X44(p4_4) And y8 = Y44(p4_4) Then
+        For p4 = value4 To i4 - 10
+            If p4enable And x8 = X44(p4) And y8 = Y44(p4) Then
                 Startvalue()
                 p4enable = False
                 MsgBox("P4 stirbt")
             End If
         Next
 
-        For p1_2 = value To i - 10
-            If p1enable And x2 = X(p1_2) And y2 = Y(p1_2) Then
+        For p1 = value To i - 10
+            If p1enable And x2 = X(p1) And y2 = Y(p1) Then
                 Startvalue()
                 MsgBox("P1 stirbt")
                 p1enable = False
             End If
         Next
 
-        For p1_22 = value2 To i2
-            If p1enable And p2enable And x2 = X22(p1_22) And y2 = Y22(p1_22) Then
+        For p1_2 = value2 To i2
+            If p1enable And p2enable And x2 = X22(p1_2) And y2 = Y22(p1_2) Then
                 Startvalue()
                 p1enable = False
                 MsgBox("P1 stirbt")
